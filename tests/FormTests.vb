@@ -103,4 +103,15 @@ Public Class FormTests
             Assert.Equal(Names, shown)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub OpenShowsTheValueStoredAfterEachStatisticsName()
+        Dim offsets As Long() = Nothing
+        Dim path = NewSave(offsets)
+        Using form As New Form1()
+            Open(form, path)
+            Assert.Equal(Values, Enumerable.Range(1, 97).Select(Function(n) Input(form, n).Value))
+        End Using
+        File.Delete(path)
+    End Sub
 End Class
