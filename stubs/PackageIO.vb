@@ -1,5 +1,5 @@
-' Stand-in for the PackageIO library, which no package registry here serves: a file reader
-' over System.IO with only the members that src/ calls.
+' Stand-in for the PackageIO library, which no package registry here serves: a file reader and
+' writer over System.IO with only the members that src/ calls.
 Namespace PackageIO
 
     Public Enum Endian
@@ -15,7 +15,7 @@ Namespace PackageIO
         Null
     End Enum
 
-    ''' <summary>An open file with a position and a byte order.</summary>
+    ''' <summary>An open file with a position and a byte order, shared by Reader and Writer.</summary>
     Public MustInherit Class FileIO
         Protected ReadOnly Stream As FileStream
         Private ReadOnly _order As Endian
@@ -95,6 +95,21 @@ Namespace PackageIO
         Private Shared Function AsciiUpper(b As Byte) As Byte
             Return If(b >= 97 AndAlso b <= 122, CByte(b - 32), b)
         End Function
+    End Class
+
+    Public Class Writer
+        Inherits FileIO
+
+        Public Sub New(path As String, order As Endian, position As Long, access As FileAccess, share As FileShare)
+            MyBase.New(path, order, position, access, share)
+        End Sub
+
+        ''' <summary>Writes four bytes in the writer's byte order over those at the position.</summary>
+        Public Sub WriteInt32(value As Integer)
+            Dim bytes = BitConverter.GetBytes(value)
+            Arrange(bytes)
+            Stream.Write(bytes, 0, 4)
+        End Sub
     End Class
 
 End Namespace

@@ -114,4 +114,37 @@ Public Class FormTests
         End Using
         File.Delete(path)
     End Sub
+
+    <Fact>
+    Public Sub SaveWritesEditedValuesAtTheirOffsetsAndNothingElse()
+        Dim offsets As Long() = Nothing
+        Dim path = NewSave(offsets)
+        Dim expected = File.ReadAllBytes(path)
+        Dim edited = Values.ToArray()
+        edited(4) = 123456
+        edited(39) = -42
+        edited(89) = 7
+        Using form As New Form1()
+            Open(form, path)
+            Input(form, 5).Value = edited(4)
+            Input(form, 40).Text = "-42"
+            Input(form, 90).Value = edited(89)
+            form.ButtonItem2.RaiseClick()
+        End Using
+        For Each i In {4, 39, 89}
+            BigEndian(edited(i)).CopyTo(expected, offsets(i))
+        Next
+        Assert.Equal(expected, File.ReadAllBytes(path))
+        Using form As New Form1()
+            Open(form, path)
+            Assert.Equal(edited, Enumerable.Range(1, 97).Select(Function(n) Input(form, n).Value))
+        End Using
+
+        File.Delete(path)
+
+        ' Save before any Open has no file to write to: it does nothing and the program goes on.
+        Using form As New Form1()
+            form.ButtonItem2.RaiseClick()
+        End Using
+    End Sub
 End Class
