@@ -232,10 +232,8 @@ Namespace DevComponents.DotNetBar
                 Dim tab = TryCast(place.Key, RibbonTabItem)
                 If tab IsNot Nothing Then
                     tab.Checked = True
-                ElseIf place.Key.SubItems.Count > 0 Then
-                    ShowMenu(place.Key, New Point(place.Value.Left, place.Value.Bottom))
                 Else
-                    place.Key.RaiseClick()
+                    ShowMenu(place.Key, New Point(place.Value.Left, place.Value.Bottom))
                 End If
                 Return
             Next
