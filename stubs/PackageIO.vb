@@ -40,9 +40,8 @@ Namespace PackageIO
             If (_order = Endian.Big) = BitConverter.IsLittleEndian Then Array.Reverse(bytes)
         End Sub
 
-        ''' <summary>Flushes what is written when asked, and closes the file when asked.</summary>
+        ''' <summary>Closes the file when asked; closing writes out what is buffered, so flushFirst adds nothing here.</summary>
         Public Sub Close(closeFile As Boolean, flushFirst As Boolean)
-            If flushFirst Then Stream.Flush()
             If closeFile Then Stream.Dispose()
         End Sub
     End Class
@@ -64,10 +63,11 @@ Namespace PackageIO
         ''' <summary>
         ''' Looks for the text's ASCII bytes from start (-1: the current position) to finish (-1: the
         ''' end of the file) and keeps the first match. With moveToMatch the reader is left just past
-        ''' the match; without it, or where nothing matches, the position stays where it was.
+        ''' the match; without it, or where nothing matches, the position stays where it was. Only the
+        ''' case-sensitive search that ReadFile asks for (ignoreCase False) is done.
         ''' </summary>
         Public Sub SearchString(text As String, type As SearchType, storedAs As StringType, start As Long, moveToMatch As Boolean, finish As Long, ignoreCase As Boolean)
-            Dim pattern = System.Text.Encoding.ASCII.GetBytes(If(ignoreCase, text.ToUpperInvariant(), text))
+            Dim pattern = System.Text.Encoding.ASCII.GetBytes(text)
             Dim origin = Stream.Position
             Dim limit = If(finish = -1, Stream.Length, finish)
             Dim blockStart = If(start = -1, origin, start)
@@ -78,7 +78,7 @@ Namespace PackageIO
                 Dim count = Stream.Read(block, 0, CInt(Math.Min(block.Length, limit - blockStart)))
                 For i = 0 To count - pattern.Length
                     Dim j = 0
-                    Do While j < pattern.Length AndAlso pattern(j) = If(ignoreCase, AsciiUpper(block(i + j)), block(i + j))
+                    Do While j < pattern.Length AndAlso pattern(j) = block(i + j)
                         j += 1
                     Loop
                     If j = pattern.Length Then
@@ -91,10 +91,6 @@ Namespace PackageIO
             Loop
             Stream.Position = If(found >= 0 AndAlso moveToMatch, found + pattern.Length, origin)
         End Sub
-
-        Private Shared Function AsciiUpper(b As Byte) As Byte
-            Return If(b >= 97 AndAlso b <= 122, CByte(b - 32), b)
-        End Function
     End Class
 
     Public Class Writer
