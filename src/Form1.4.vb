@@ -10,8 +10,8 @@ Partial Public Class Form1
         Dim O As New OpenFileDialog
         O.Title = "Open Skyrim .exs Save"
         ' ShowDialog blocks until the dialog closes, so FileName below is read only after the user
-        ' has finished choosing.
-        O.ShowDialog()
+        ' has finished choosing. If the dialog is cancelled or closed, the open file stays as it was.
+        If O.ShowDialog() <> DialogResult.OK Then Return
         FilePath = O.FileName
         ReadFile()
     End Sub

@@ -111,6 +111,14 @@ Public Class FormTests
         Using form As New Form1()
             Open(form, path)
             Assert.Equal(Values, Enumerable.Range(1, 97).Select(Function(n) Input(form, n).Value))
+
+            ' Open again, and cancel the dialog: the open file and its values stay.
+            form.Show()
+            Dim cancel As New Timer With {.Interval = 200, .Enabled = True}
+            AddHandler cancel.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList().ForEach(Sub(f) f.Close())
+            form.ButtonItem1.RaiseClick()
+            cancel.Dispose()
+            Assert.Equal(Values, Enumerable.Range(1, 97).Select(Function(n) Input(form, n).Value))
         End Using
         File.Delete(path)
     End Sub
