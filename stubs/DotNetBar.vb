@@ -272,7 +272,7 @@ Namespace DevComponents.Editors
 
     ''' <summary>
     ''' A box that holds one Integer over the whole Int32 range. Its Text is its Value: text set on
-    ''' it or typed into it is read back as the Value, and setting the Value shows it as text.
+    ''' it or typed into it is read back as the Value.
     ''' </summary>
     Public Class IntegerInput
         Inherits TextBox
@@ -286,15 +286,12 @@ Namespace DevComponents.Editors
             Text = "0"
         End Sub
 
-        Public Property Value As Integer
+        Public ReadOnly Property Value As Integer
             Get
                 Dim number As Integer
                 Integer.TryParse(Text, number)
                 Return number
             End Get
-            Set(value As Integer)
-                Text = value.ToString()
-            End Set
         End Property
 
         ' Only digits, a minus sign and editing keys may be typed.

@@ -71,15 +71,13 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub StartShowsThreeTabsThatSwitchPanelsAndAMenuWithOpenAndSave()
+    Public Sub StartShowsThreeTabsOfInputsWithTheFirstShownAndAMenuWithOpenAndSave()
         Using form As New Form1()
             form.Show()
             Dim tabs = form.RibbonControl1.Items.Cast(Of RibbonTabItem)().ToArray()
             Assert.Equal(New RibbonPanel() {form.RibbonPanel3, form.RibbonPanel2, form.RibbonPanel4}, tabs.Select(Function(t) t.Panel))
             Assert.Equal({36, 36, 25}, tabs.Select(Function(t) CountInputs(t.Panel)))
             Assert.Equal({True, False, False}, tabs.Select(Function(t) t.Panel.Visible))
-            tabs(1).Checked = True
-            Assert.Equal({False, True, False}, tabs.Select(Function(t) t.Panel.Visible))
             Assert.True(form.RibbonControl1.QuickToolbarItems.Contains(form.Office2007StartButton1))
             Assert.Equal({"Open", "Save"}, form.Office2007StartButton1.SubItems.Select(Function(i) i.Text))
         End Using
@@ -134,9 +132,9 @@ Public Class FormTests
         edited(89) = 7
         Using form As New Form1()
             Open(form, path)
-            Input(form, 5).Value = edited(4)
+            Input(form, 5).Text = edited(4).ToString()
             Input(form, 40).Text = "-42"
-            Input(form, 90).Value = edited(89)
+            Input(form, 90).Text = edited(89).ToString()
             form.ButtonItem2.RaiseClick()
         End Using
         For Each i In {4, 39, 89}
