@@ -1,10 +1,6 @@
 #Region "Imports"
 Imports DevComponents.DotNetBar
-Imports DevComponents.Editors
 Imports System.IO
-Imports Microsoft.Win32
-Imports System.CodeDom.Compiler
-Imports System.Resources
 Imports PackageIO
 #End Region
 
