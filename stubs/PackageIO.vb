@@ -55,7 +55,7 @@ Namespace PackageIO
 
         Public Function ReadInt32() As Integer
             Dim bytes(3) As Byte
-            If Stream.Read(bytes, 0, 4) < 4 Then Throw New EndOfStreamException()
+            If Stream.Read(bytes, 0, bytes.Length) < bytes.Length Then Throw New EndOfStreamException()
             Arrange(bytes)
             Return BitConverter.ToInt32(bytes, 0)
         End Function
@@ -104,7 +104,7 @@ Namespace PackageIO
         Public Sub WriteInt32(value As Integer)
             Dim bytes = BitConverter.GetBytes(value)
             Arrange(bytes)
-            Stream.Write(bytes, 0, 4)
+            Stream.Write(bytes, 0, bytes.Length)
         End Sub
     End Class
 

@@ -30,7 +30,7 @@ Public Class FormTests
         "Trespasses"}
 
     ''' <summary>Each statistic's value in the test save; one is negative, and no two are equal.</summary>
-    Private Shared ReadOnly Values As Integer() = Enumerable.Range(1, 97).Select(Function(n) If(n = 50, -5, 1000 * n + 7)).ToArray()
+    Private Shared ReadOnly Values As Integer() = Enumerable.Range(1, Names.Length).Select(Function(n) If(n = 50, -5, 1000 * n + 7)).ToArray()
 
     Private Shared Function Input(form As Form1, n As Integer) As IntegerInput
         Return CType(form.Controls.Find("ii" & n, True).Single(), IntegerInput)
@@ -47,9 +47,9 @@ Public Class FormTests
     ''' </summary>
     Private Shared Function NewSave(ByRef offsets As Long()) As String
         Dim path = IO.Path.GetTempFileName()
-        offsets = New Long(96) {}
+        offsets = New Long(Names.Length - 1) {}
         Using data As New FileStream(path, FileMode.Create)
-            For i = 0 To 96
+            For i = 0 To Names.Length - 1
                 data.Write(Enumerable.Repeat(CByte(&HC3), 3 + i Mod 5).ToArray(), 0, 3 + i Mod 5)
                 Dim name = Text.Encoding.ASCII.GetBytes(Names(i))
                 data.Write({0, CByte(name.Length)}, 0, 2)
@@ -90,7 +90,7 @@ Public Class FormTests
     <Fact>
     Public Sub EachInputSitsBesideItsStatisticsName()
         Using form As New Form1()
-            Dim shown = Enumerable.Range(1, 97).Select(
+            Dim shown = Enumerable.Range(1, Names.Length).Select(
                 Function(n)
                     Dim box = Input(form, n)
                     Dim label = box.Parent.Controls.OfType(Of LabelX)().
@@ -108,7 +108,7 @@ Public Class FormTests
         Dim path = NewSave(offsets)
         Using form As New Form1()
             Open(form, path)
-            Assert.Equal(Values, Enumerable.Range(1, 97).Select(Function(n) Input(form, n).Value))
+            Assert.Equal(Values, Enumerable.Range(1, Names.Length).Select(Function(n) Input(form, n).Value))
 
             ' Open again, and cancel the dialog: the open file and its values stay.
             form.Show()
@@ -116,7 +116,7 @@ Public Class FormTests
             AddHandler cancel.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList().ForEach(Sub(f) f.Close())
             form.ButtonItem1.RaiseClick()
             cancel.Dispose()
-            Assert.Equal(Values, Enumerable.Range(1, 97).Select(Function(n) Input(form, n).Value))
+            Assert.Equal(Values, Enumerable.Range(1, Names.Length).Select(Function(n) Input(form, n).Value))
         End Using
         File.Delete(path)
     End Sub
@@ -143,7 +143,7 @@ Public Class FormTests
         Assert.Equal(expected, File.ReadAllBytes(path))
         Using form As New Form1()
             Open(form, path)
-            Assert.Equal(edited, Enumerable.Range(1, 97).Select(Function(n) Input(form, n).Value))
+            Assert.Equal(edited, Enumerable.Range(1, Names.Length).Select(Function(n) Input(form, n).Value))
         End Using
 
         File.Delete(path)
